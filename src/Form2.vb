@@ -11,6 +11,7 @@ Public Class Form2
     End Sub
 
     Private Sub ExiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExiteToolStripMenuItem.Click
+        NotifyIcon1.Visible = False
         ' Also closes every open note window.
         Application.Exit()
     End Sub
