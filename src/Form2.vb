@@ -3,7 +3,7 @@ Public Class Form2
     ''' <summary>
     ''' This is the main form, so closing it ends the app. It only hosts the tray icon and menu.
     ''' </summary>
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         'Hide Form Completly
         Me.Hide()
 

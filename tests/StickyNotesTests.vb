@@ -22,6 +22,8 @@ Public Class StickyNotesTests
         Dim main = DirectCast(New TrayApplication().CreatedMainForm(), Form2)
         Try
             main.Show()
+            Application.DoEvents()
+            Assert.False(main.Visible)
             Assert.True(main.NotifyIcon1.Visible)
             Assert.NotNull(main.NotifyIcon1.Icon)
             Assert.Same(main.ContextMenuStrip1, main.NotifyIcon1.ContextMenuStrip)
