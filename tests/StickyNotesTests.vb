@@ -19,8 +19,7 @@ Public Class StickyNotesTests
 
     <Fact>
     Public Sub StartShowsTheTrayIconWithItsMenu()
-        Dim main = DirectCast(New TrayApplication().CreatedMainForm(), Form2)
-        Try
+        Using main = DirectCast(New TrayApplication().CreatedMainForm(), Form2)
             main.Show()
             Application.DoEvents()
             Assert.False(main.Visible)
@@ -28,10 +27,7 @@ Public Class StickyNotesTests
             Assert.NotNull(main.NotifyIcon1.Icon)
             Assert.Same(main.ContextMenuStrip1, main.NotifyIcon1.ContextMenuStrip)
             Assert.Equal({"Add New Note", "Exit"}, main.ContextMenuStrip1.Items.Cast(Of ToolStripItem)().Select(Function(item) item.Text))
-        Finally
-            main.NotifyIcon1.Visible = False
-            main.Dispose()
-        End Try
+        End Using
     End Sub
 
     <Fact>
