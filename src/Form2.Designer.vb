@@ -24,7 +24,7 @@ Partial Class Form2
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.AddNewNotesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ExiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextMenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -37,7 +37,7 @@ Partial Class Form2
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddNewNotesToolStripMenuItem, Me.ExiteToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddNewNotesToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(155, 48)
         '
@@ -47,11 +47,11 @@ Partial Class Form2
         Me.AddNewNotesToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.AddNewNotesToolStripMenuItem.Text = "Add New Note"
         '
-        'ExiteToolStripMenuItem
+        'ExitToolStripMenuItem
         '
-        Me.ExiteToolStripMenuItem.Name = "ExiteToolStripMenuItem"
-        Me.ExiteToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.ExiteToolStripMenuItem.Text = "Exit"
+        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.ExitToolStripMenuItem.Text = "Exit"
         '
         'Form2
         '
@@ -70,5 +70,5 @@ Partial Class Form2
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents AddNewNotesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

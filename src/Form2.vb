@@ -10,7 +10,7 @@ Public Class Form2
         NotifyIcon1.ShowBalloonTip(30, "I'm Right here!", "I represent Simple notes." + vbNewLine + "Right click me options.", ToolTipIcon.Info)
     End Sub
 
-    Private Sub ExiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExiteToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         NotifyIcon1.Visible = False
         ' Also closes every open note window.
         Application.Exit()

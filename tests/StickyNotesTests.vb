@@ -59,7 +59,7 @@ Public Class StickyNotesTests
             tray.AddNewNotesToolStripMenuItem.PerformClick()
             tray.AddNewNotesToolStripMenuItem.PerformClick()
             Assert.Equal(2, OpenNotes().Length)
-            tray.ExiteToolStripMenuItem.PerformClick()
+            tray.ExitToolStripMenuItem.PerformClick()
             Assert.Empty(OpenNotes())
             Assert.False(tray.NotifyIcon1.Visible)
         End Using
